@@ -1,0 +1,10 @@
+''' <summary>
+''' Help window; its text is loaded from the form's resource file.
+''' </summary>
+Public Class Form2
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Me.Close()
+
+    End Sub
+End Class
