@@ -23,8 +23,8 @@ Public Class FormTests
 
     ''' <summary>
     ''' Runs start, which opens windows as a user's click would, and hands each new window to answer,
-    ''' which must close it; one left open is closed a second later. Returns the new windows in the
-    ''' order they opened.
+    ''' which must close it; a dialog left open is ended a second later with Abort. Returns the new
+    ''' windows in the order they opened.
     ''' </summary>
     Private Shared Function Answering(ByVal start As Action, ByVal answer As Action(Of Form)) As List(Of Form)
         Dim opened As List(Of Form) = Application.OpenForms.Cast(Of Form)().ToList()
@@ -39,7 +39,7 @@ Public Class FormTests
                                                answer(window)
                                            End If
                                        Next
-                                       If ticks = 20 Then opened.Last().Close()
+                                       If ticks = 20 Then opened.Last().DialogResult = DialogResult.Abort
                                    End Sub
             timer.Start()
             start()
